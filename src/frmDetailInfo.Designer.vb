@@ -17,6 +17,22 @@ Partial Class frmDetailInfo
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    Private Sub InitializeComponent()
+        Label16 = New Label With {.Text = "名称", .Location = New Point(10, 23)}
+        txtProduct_Name = New TextBox With {.ReadOnly = True, .Location = New Point(80, 20)}
+        Label17 = New Label With {.Text = "数量", .Location = New Point(10, 53)}
+        txtAmount = New TextBox With {.Location = New Point(80, 50)}
+        Label1 = New Label With {.Text = "单价", .Location = New Point(10, 83)}
+        txtProductPrice = New TextBox With {.Location = New Point(80, 80)}
+        Label2 = New Label With {.Text = "金额", .Location = New Point(10, 113)}
+        txtProduct_Money = New TextBox With {.ReadOnly = True, .Location = New Point(80, 110)}
+        cmdSave = New Button With {.Text = "保存", .Location = New Point(80, 145)}
+        cmdExit = New Button With {.Text = "取消", .Location = New Point(165, 145)}
+        Controls.AddRange({txtProduct_Name, txtAmount, txtProductPrice, txtProduct_Money, cmdSave, cmdExit, Label16, Label17, Label1, Label2})
+        KeyPreview = True
+        Text = "明细"
+    End Sub
+
     Friend WithEvents txtAmount As System.Windows.Forms.TextBox
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -9,5 +9,9 @@ Namespace My
         <Global.System.Diagnostics.DebuggerNonUserCode()>  _
         Public Sub New()
         End Sub
+
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.XgMaterialAudit.frmMain
+        End Sub
     End Class
 End Namespace
