@@ -2,4 +2,4 @@
 # As root, PostgreSQL running: role and database xg (password xg), then schema.sql.
 cd "$(dirname "$0")"
 su postgres -c "psql -qc \"create role xg login password 'xg'\"; createdb -O xg xg" 2>/dev/null
-PGOPTIONS=--client-min-messages=warning PGPASSWORD=xg psql -q -v ON_ERROR_STOP=1 -h localhost -U xg xg -f schema.sql
+PGPASSWORD=xg psql -q -v ON_ERROR_STOP=1 -h localhost -U xg xg -f schema.sql

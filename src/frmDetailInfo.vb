@@ -12,7 +12,7 @@ Public Class frmDetailInfo
     End Sub
 
     Private Sub frmDetailInfo_KeyDown(sender As Object, e As KeyEventArgs)
-        If e.KeyCode = Keys.Enter Then SelectNextControl(ActiveControl, True, True, True, True)
+        If e.KeyCode = Keys.Enter Then ProcessTabKey(True)
         If e.KeyCode = Keys.Escape Then Close()
     End Sub
 

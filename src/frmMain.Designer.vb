@@ -28,23 +28,24 @@ Partial Class frmMain
         tbSearch = New ToolBarButton("查询")
         tbReflash = New ToolBarButton("刷新")
         tbExit = New ToolBarButton("退出")
-        ToolBarButton1 = New ToolBarButton With {.Style = ToolBarButtonStyle.Separator}
-        ToolBarButton2 = New ToolBarButton With {.Style = ToolBarButtonStyle.Separator}
-        ToolBarButton4 = New ToolBarButton With {.Style = ToolBarButtonStyle.Separator}
-        ToolBarButton5 = New ToolBarButton With {.Style = ToolBarButtonStyle.Separator}
-        ToolBarButton6 = New ToolBarButton With {.Style = ToolBarButtonStyle.Separator}
+        Dim nSeparator As ToolBarButtonStyle = ToolBarButtonStyle.Separator
+        ToolBarButton1 = New ToolBarButton With {.Style = nSeparator}
+        ToolBarButton2 = New ToolBarButton With {.Style = nSeparator}
+        ToolBarButton4 = New ToolBarButton With {.Style = nSeparator}
+        ToolBarButton5 = New ToolBarButton With {.Style = nSeparator}
+        ToolBarButton6 = New ToolBarButton With {.Style = nSeparator}
         TBMain = New ToolBar With {.ImageList = ImageList1}
         TBMain.Buttons.AddRange({tbAudit, ToolBarButton1, tbCancel, ToolBarButton2, tbUp, tbDown, ToolBarButton4, tbSearch, ToolBarButton5, tbReflash, ToolBarButton6, tbExit})
         dvMain = New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
         lnk_All = New LinkLabel With {.Text = "全选", .Location = New Point(10, 18)}
         lnk_AllNo = New LinkLabel With {.Text = "全不选", .Location = New Point(110, 18)}
-        Label1 = New Label With {.Text = "勾选单据后审核", .Location = New Point(210, 18), .AutoSize = True}
+        Label1 = New Label With {.Text = "勾选单据后审核", .Location = New Point(210, 18)}
         GroupBox1 = New GroupBox With {.Text = "出库单", .Dock = DockStyle.Fill, .Padding = New Padding(3, 40, 3, 3)}
         GroupBox1.Controls.AddRange({dvMain, lnk_All, lnk_AllNo, Label1})
         dvDetail = New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .ReadOnly = True}
         btnUpdatePrice = New Button With {.Text = "单价记录", .Location = New Point(10, 14)}
         Label2 = New Label With {.Text = "出库明细", .Location = New Point(100, 18)}
-        lblTip = New Label With {.Text = "双击单据改单头，双击明细改数量单价", .Location = New Point(200, 18), .AutoSize = True}
+        lblTip = New Label With {.Text = "双击单据改单头，双击明细改数量单价", .Location = New Point(200, 18), .Width = 300}
         GroupBox2 = New GroupBox With {.Text = "明细", .Dock = DockStyle.Fill, .Padding = New Padding(3, 40, 3, 3)}
         GroupBox2.Controls.AddRange({dvDetail, btnUpdatePrice, Label2, lblTip})
         SplitContainer1 = New SplitContainer With {.Dock = DockStyle.Fill, .Orientation = Orientation.Horizontal}

@@ -36,7 +36,11 @@ Public Class frmMain
             "a.Request_Date as 申请日期, a.ZK as 折扣, case a.Audit_Flag when 1 then '已审核' else '未审核' end as 状态, (select sum(Product_Money) " & _
             "from T_Factory_Detail where Factory_ID = a.ID) as 金额 from T_Factory a left join T_Dept b on a.Dept_ID = b.ID" & m_strSql, m_oParam)
         dvMain.DataSource = T_SYS_POS_DBBindingSource
+        For Each c As DataGridViewColumn In dvMain.Columns
+            c.ReadOnly = c.Index > 0
+        Next
         T_SYS_POS_DBBindingSource.Position = nPos
+        T_SYS_POS_DBBindingSource_CurrentChanged(Nothing, Nothing)
     End Sub
 
     Private Sub T_SYS_POS_DBBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles T_SYS_POS_DBBindingSource.CurrentChanged

@@ -18,9 +18,9 @@ Partial Class frmMainInfo
         Label11 = New Label With {.Text = "单号", .Location = New Point(10, 23)}
         txtOrder_No = New TextBox With {.Location = New Point(80, 20)}
         Label1 = New Label With {.Text = "出库日期", .Location = New Point(10, 53)}
-        txtFactory_Date = New DateTimePicker With {.Location = New Point(80, 50)}
+        txtFactory_Date = New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Location = New Point(80, 50)}
         Label2 = New Label With {.Text = "申请日期", .Location = New Point(10, 83)}
-        txtRequest_Date = New DateTimePicker With {.Location = New Point(80, 80)}
+        txtRequest_Date = New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Location = New Point(80, 80)}
         Label3 = New Label With {.Text = "折扣", .Location = New Point(10, 113)}
         txtZK = New TextBox With {.Location = New Point(80, 110)}
         chkZD = New CheckBox With {.Text = "整单打折", .Location = New Point(80, 140)}

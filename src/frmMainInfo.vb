@@ -21,7 +21,7 @@ Partial Public Class frmMainInfo
     End Sub
 
     Private Sub frmMainInfo_KeyDown(sender As Object, e As KeyEventArgs)
-        If e.KeyCode = Keys.Enter Then SelectNextControl(ActiveControl, True, True, True, True)
+        If e.KeyCode = Keys.Enter Then ProcessTabKey(True)
         If e.KeyCode = Keys.Escape Then Close()
     End Sub
 

@@ -14,11 +14,11 @@ Partial Public Class frmPriceRecord
 
     Private Sub frmPriceRecord_Load(sender As Object, e As EventArgs)
         frm1 = Me.Owner
-        m_strProduct_ID = frm1.dvDetail.CurrentRow.DataBoundItem!Product_ID
-        With funGetTable("select Product_Code, Product_Name, Product_Unit from T_Product where ID = ?", CInt(m_strProduct_ID)).Rows(0)
-            txtProduct_Code.Text = !Product_Code
-            txtProduct_Name.Text = !Product_Name
-            txtProduct_Unit.Text = !Product_Unit
+        With frm1.dvDetail.CurrentRow.DataBoundItem
+            m_strProduct_ID = !Product_ID
+            txtProduct_Code.Text = !编码
+            txtProduct_Name.Text = !名称
+            txtProduct_Unit.Text = !单位
         End With
         LoadData()
     End Sub

@@ -19,9 +19,9 @@ Partial Class frmSearch
 
     Private Sub InitializeComponent()
         Label1 = New Label With {.Text = "出库日期", .Location = New Point(10, 23)}
-        txtFactory_Date = New DateTimePicker With {.Location = New Point(80, 20)}
+        txtFactory_Date = New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Location = New Point(80, 20)}
         Label3 = New Label With {.Text = "至", .Location = New Point(10, 53)}
-        txtFactory_DateE = New DateTimePicker With {.Location = New Point(80, 50)}
+        txtFactory_DateE = New DateTimePicker With {.Format = DateTimePickerFormat.Short, .Location = New Point(80, 50)}
         Label2 = New Label With {.Text = "部门", .Location = New Point(10, 83)}
         cmbDept_Other = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Location = New Point(80, 80)}
         rbAudit_No = New RadioButton With {.Text = "未审核", .Location = New Point(80, 110)}

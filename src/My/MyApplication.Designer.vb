@@ -11,7 +11,7 @@ Namespace My
         End Sub
 
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.XgMaterialAudit.frmMain
+            Me.MainForm = frmMain
         End Sub
     End Class
 End Namespace
