@@ -4,11 +4,11 @@ Public Class frmSearch
 
     Public Sub New()
         InitializeComponent()
-        ' Wired only here, so frmDown_Load runs once per Load.
-        AddHandler Me.Load, AddressOf frmDown_Load
+        ' Wired only here, so frmSearch_Load runs once per Load.
+        AddHandler Me.Load, AddressOf frmSearch_Load
     End Sub
 
-    Private Sub frmDown_Load(sender As Object, e As EventArgs)
+    Private Sub frmSearch_Load(sender As Object, e As EventArgs)
         frm1 = Me.Owner
         cmbDept_Other.Items.Add(New item("", "全部"))
         For Each r As DataRow In funGetTable("select ID, Dept_Name from T_Dept order by ID").Rows
