@@ -25,11 +25,11 @@ Partial Class frmPriceRecord
         GroupBox1.Controls.AddRange({txtProduct_Code, txtProduct_Name, txtProduct_Unit, Label11, Label14, Label16})
         Label19 = New Label With {.Text = "最近次数", .Location = New Point(10, 23)}
         txtTimes = New TextBox With {.Text = "10", .Location = New Point(70, 20)}
-        btmSave = New Button With {.Text = "查询", .Location = New Point(180, 18)}
+        btnSearch = New Button With {.Text = "查询", .Location = New Point(180, 18)}
         btnCancel = New Button With {.Text = "关闭", .Location = New Point(265, 18)}
         dvSearch = New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False}
         GroupBox2 = New GroupBox With {.Text = "单价记录", .Dock = DockStyle.Fill, .Padding = New Padding(3, 50, 3, 3)}
-        GroupBox2.Controls.AddRange({dvSearch, txtTimes, btmSave, btnCancel, Label19})
+        GroupBox2.Controls.AddRange({dvSearch, txtTimes, btnSearch, btnCancel, Label19})
         ClientSize = New Size(470, 360)
         Controls.AddRange({GroupBox2, GroupBox1})
         Text = "单价记录"
@@ -37,7 +37,7 @@ Partial Class frmPriceRecord
 
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents btnCancel As System.Windows.Forms.Button
-    Friend WithEvents btmSave As System.Windows.Forms.Button
+    Friend WithEvents btnSearch As System.Windows.Forms.Button
     Friend WithEvents dvSearch As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents txtTimes As System.Windows.Forms.TextBox

@@ -34,7 +34,7 @@ Partial Public Class frmPriceRecord
         Me.Close()
     End Sub
 
-    Private Sub btmSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btmSave.Click
+    Private Sub btnSearch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSearch.Click
         LoadData()
     End Sub
 

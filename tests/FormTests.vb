@@ -98,7 +98,7 @@ Public Class FormTests
         f.Show(frm)
         Assert.Equal("CK003,CK002,CK001", Col(f.dvSearch, "单号"))
         f.txtTimes.Text = "2"
-        f.btmSave.PerformClick()
+        f.btnSearch.PerformClick()
         Assert.Equal("CK003,CK002", Col(f.dvSearch, "单号"))
     End Sub
 End Class
